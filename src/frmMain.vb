@@ -6,8 +6,7 @@ Public Class frmMain
         'If the user inputs valid numbers, the factors are shown, otherwise a warning is shown in a messagebox
         If (IsPositiveWhole(txtNumber.Text)) Then
             ' The text is converted to Integer here, and the Integer.MaxValue bound in
-            ' IsPositiveWhole keeps that from overflowing. Zero also passes that check and shows
-            ' an empty string.
+            ' IsPositiveWhole keeps that from overflowing.
             txtFactors.Text = FindPrimeFactors(txtNumber.Text)
         Else
             MessageBox.Show("You did not enter a positive, whole number.", "Invalid Input")
@@ -21,7 +20,7 @@ Public Class frmMain
         'Is it a valid number
         If (IsNumeric(inNumber)) Then
             'Is it a whole number
-            If (CDbl(inNumber) = CDbl(Int(inNumber)) And CDbl(inNumber) >= 0 And CDbl(inNumber) <= Integer.MaxValue) Then
+            If (CDbl(inNumber) = CDbl(Int(inNumber)) And CDbl(inNumber) > 0 And CDbl(inNumber) <= Integer.MaxValue) Then
                 Return True
             End If
         End If
